@@ -299,7 +299,7 @@ Partial Friend Class Form2
         intCounter = 0
         intRolls = 0
         intPos = 0
-        If chkDPin.CheckState = vbUnchecked Then
+        If chkDPin.CheckState = CheckState.Unchecked Then
             SelectBattingStyle()
             If intCounter = -1 Then
                 intRolls = MsgBox("You must select a batting style", , "Range - Infield")
