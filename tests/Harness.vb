@@ -1,0 +1,69 @@
+Imports System.Collections.Generic
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>Opens Form2 as the program does and answers its message and input boxes.</summary>
+Friend Class Harness
+    Implements IDisposable
+
+    Public ReadOnly Form As Form2
+    ''' <summary>The text of every message box answered, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly replies As New Queue(Of String)
+    Private ReadOnly answered As New HashSet(Of Form)
+    Private WithEvents answerer As New Timer With {.Interval = 20}
+
+    Public Sub New()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Form = New Form2()
+        Form.Show()
+        Application.DoEvents()
+        answerer.Start()
+    End Sub
+
+    ''' <summary>Queues the answers for the next dialogs: a button caption, or the text for an
+    ''' input box. A dialog with no queued answer is closed with OK.</summary>
+    Public Sub Reply(ParamArray answers() As String)
+        For Each answer As String In answers
+            replies.Enqueue(answer)
+        Next
+    End Sub
+
+    Private Sub Answer(sender As Object, e As EventArgs) Handles answerer.Tick
+        For Each dialog As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+            If dialog Is Form OrElse Not dialog.Modal OrElse Not answered.Add(dialog) Then Continue For
+            Dim text As FieldInfo = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            If text IsNot Nothing Then Messages.Add(CStr(text.GetValue(dialog)))
+            Dim reply As String = If(replies.Count > 0, replies.Dequeue(), "OK")
+            Dim buttons = AllControls(dialog).OfType(Of Button)()
+            Dim box As TextBox = AllControls(dialog).OfType(Of TextBox)().FirstOrDefault()
+            If box IsNot Nothing Then
+                box.Text = reply
+                reply = "OK"
+            End If
+            buttons.First(Function(b) b.Text.Replace("&", "") = reply).PerformClick()
+        Next
+    End Sub
+
+    Private Shared Function AllControls(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    ''' <summary>Clicks a button as the user does: only a shown button responds.</summary>
+    Public Sub Click(button As Button)
+        Assert.True(button.Visible, button.Name & " is not shown")
+        button.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>The raw history in List1, oldest first.</summary>
+    Public Function History() As List(Of String)
+        Return Form.List1.Items.Cast(Of Object)().Select(Function(o) CStr(o)).ToList()
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        answerer.Stop()
+        Form.Dispose()
+    End Sub
+End Class
