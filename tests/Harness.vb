@@ -57,6 +57,34 @@ Friend Class Harness
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Ticks an option or box as the user does: only a shown, enabled one.</summary>
+    Public Sub Pick(choice As Control)
+        Assert.True(choice.Visible AndAlso choice.Enabled, choice.Name & " cannot be picked")
+        If TypeOf choice Is RadioButton Then DirectCast(choice, RadioButton).Checked = True Else DirectCast(choice, CheckBox).Checked = True
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Select Season with the year typed into its prompt.</summary>
+    Public Sub SelectSeason(Optional year As String = "2004")
+        Reply(year)
+        Click(Form.cmdYear)
+    End Sub
+
+    ''' <summary>Opens a chart from the chart menu, with Show Dice Rolls ticked.</summary>
+    Public Sub OpenChart(index As Short)
+        If Form.cmdYear.Visible Then SelectSeason()
+        Form.chkDiceRolls.Checked = True
+        Click(Form.cmdChart(index))
+    End Sub
+
+    ''' <summary>The fields of a season file, as Input reads them: comma-separated, quotes
+    ''' dropped.</summary>
+    Public Shared Function Fields(file As String) As List(Of String)
+        Return Text.RegularExpressions.Regex.Matches(IO.File.ReadAllText(file), """([^""]*)""|[^,\r\n]+").
+            Cast(Of Text.RegularExpressions.Match)().
+            Select(Function(m) If(m.Groups(1).Success, m.Groups(1).Value, m.Value.Trim())).ToList()
+    End Function
+
     ''' <summary>The raw history in List1, oldest first.</summary>
     Public Function History() As List(Of String)
         Return Form.List1.Items.Cast(Of Object)().Select(Function(o) CStr(o)).ToList()
