@@ -233,9 +233,9 @@ Call IncrementDiceRolls()
 End If
 
 ' The thresholds rise, so the last match is the highest index the roll reaches. Roll 50 gives 12,
-' since 48 <= 50 < 52. Entry 31 (100) is never reached by a 0-99 roll. intStyle is reused here, so
-' the batting style is gone after this.
-For intCounting = 1 To 31
+' since 48 <= 50 < 52, and rolls 0 to 3 give column 0. Entry 31 (100) is never reached by a 0-99
+' roll. intStyle is reused here, so the batting style is gone after this.
+For intCounting = 0 To 31
 'all rolls done in first column, manipulate others to line up with this column 0
 If intRolls >= arrDistance(intCounting) Then
 intStyle = intCounting

@@ -13,9 +13,9 @@ Partial Friend Class Form2
         strDirect = strDirect & strYear & "Deep.elrira"
         FileOpen(1, strDirect, OpenMode.Input)
         Input(1, intRolls)
-        ' The first value in the file is one more than the number of ballpark records. A value of
-        ' 31 reads 30 records, each a ballpark name followed by sixteen values (indexes 0 to 15).
-        For intCounting = 1 To intRolls - 1
+        ' The first value in the file is the number of ballpark records. A value of 30 reads 30
+        ' records, each a ballpark name followed by sixteen values (indexes 0 to 15).
+        For intCounting = 1 To intRolls
             Input(1, strAddText)
             intPos = 0
             Do
@@ -78,7 +78,7 @@ Partial Friend Class Form2
         Else
             lblCrazyPlay.Text = lblCrazyPlay.Text & "Runner stays in rundown, other runners may advance."
             ' intRolls now holds the MsgBox result, where 6 is Yes. Yes hands over to the chart
-            ' button, and No rolls a new runner here.
+            ' handler, and No rolls a new runner here.
             intRolls = MsgBox("Do you want to go to the Sending Runners? chart for another runner?", MsgBoxStyle.YesNo, "Defensive Manager's Choice")
             If intRolls <> 6 Then
                 lblCrazyPlay.Text = lblCrazyPlay.Text & Chr(13)
@@ -99,10 +99,10 @@ Partial Friend Class Form2
                 fraCrazyPlay.Visible = False
                 cmdCancel.Text = "&Cancel"
                 Label1.Text = "ELRIRA Assistant Program " & Chr(169) & " 2008-2020 www.tabletop-dice.example " & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Revision
-                cmdChart(9).PerformClick()
+                cmdChart_Click(cmdChart.Item(9), New System.EventArgs())
             End If
         End If
-        ' This runs after PerformClick returns, so it replaces the footer set just above.
+        ' This runs after the chart handler returns, so it replaces the footer set just above.
         Label1.Text = "ELRIRA Assistant Program " & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Revision & " www.tabletop-dice.example " & Chr(169) & "2008-2020"
     End Function
     Public Function StealError()
@@ -319,11 +319,12 @@ Partial Friend Class Form2
             cmdRundown.Visible = True
         End If
         ' Both timing options are locked whatever the outcome, so the chart used for this steal
-        ' cannot change before the follow-up roll.
+        ' cannot change before the follow-up roll. The rating buttons stay open for a Rundown,
+        ' which asks for the runner's speed on them.
         optTime(0).Enabled = False
         optTime(1).Enabled = False
         For intCounting = 0 To 13
-            optJump(intCounting).Enabled = False
+            If strAddText <> "Rundown" Then optJump(intCounting).Enabled = False
         Next
     End Function
     Public Function JumpResult()
