@@ -30,6 +30,26 @@ Friend Class Harness
         Next
     End Sub
 
+    ''' <summary>Drops the answers that no dialog took.</summary>
+    Public Sub ClearReplies()
+        replies.Clear()
+    End Sub
+
+    ''' <summary>A chart table read as the code reads it: each step whose limit the roll is under
+    ''' replaces the result, so the last one that holds wins.</summary>
+    Public Shared Function Cascade(roll As Integer, result As String, ParamArray steps() As (Limit As Integer, Name As String)) As String
+        For Each [step] In steps
+            If roll < [step].Limit Then result = [step].Name
+        Next
+        Return result
+    End Function
+
+    ''' <summary>A history entry counted from the newest, 0 being the newest.</summary>
+    Public Function Back(k As Integer) As String
+        Dim rolls = History()
+        Return rolls(rolls.Count - 1 - k)
+    End Function
+
     Private Sub Answer(sender As Object, e As EventArgs) Handles answerer.Tick
         For Each dialog As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
             If dialog Is Form OrElse Not dialog.Modal OrElse Not answered.Add(dialog) Then Continue For
@@ -60,7 +80,8 @@ Friend Class Harness
     ''' <summary>Ticks an option or box as the user does: only a shown, enabled one.</summary>
     Public Sub Pick(choice As Control)
         Assert.True(choice.Visible AndAlso choice.Enabled, choice.Name & " cannot be picked")
-        If TypeOf choice Is RadioButton Then DirectCast(choice, RadioButton).Checked = True Else DirectCast(choice, CheckBox).Checked = True
+        ' A click on a box goes through CheckState, which raises CheckStateChanged.
+        If TypeOf choice Is RadioButton Then DirectCast(choice, RadioButton).Checked = True Else DirectCast(choice, CheckBox).CheckState = CheckState.Checked
         Application.DoEvents()
     End Sub
 
