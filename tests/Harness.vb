@@ -44,10 +44,11 @@ Friend Class Harness
         Return result
     End Function
 
-    ''' <summary>A history entry counted from the newest, 0 being the newest.</summary>
+    ''' <summary>A history entry counted from the newest, 0 being the newest; "" past the
+    ''' oldest.</summary>
     Public Function Back(k As Integer) As String
         Dim rolls = History()
-        Return rolls(rolls.Count - 1 - k)
+        Return If(k < rolls.Count, rolls(rolls.Count - 1 - k), "")
     End Function
 
     Private Sub Answer(sender As Object, e As EventArgs) Handles answerer.Tick
