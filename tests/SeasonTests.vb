@@ -58,10 +58,11 @@ Public Class SeasonTests
         End Using
     End Sub
 
-    ''' <summary>Opens Deep! for an LSP batter with power 5, no wind, and rolls.</summary>
-    Private Shared Sub RollDeep(h As Harness, park As Short)
+    ''' <summary>Opens Deep! for an LSP batter (or the style given) with power 5, no wind, and
+    ''' rolls.</summary>
+    Private Shared Sub RollDeep(h As Harness, park As Short, Optional style As Short = 0)
         h.OpenChart(3)
-        h.Pick(h.Form.OptBatting(0))
+        h.Pick(h.Form.OptBatting(style))
         h.Pick(h.Form.Option1(0))
         h.Pick(h.Form.optBallpark(park))
         h.Pick(h.Form.optWind(0))
@@ -119,6 +120,23 @@ Public Class SeasonTests
                 CheckDeep(h, park)
                 h.Click(h.Form.cmdCancel)
             Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeepDistanceRollsUnderFourGiveColumnZeroWhateverTheBattingStyle()
+        Using h As New Harness()
+            For attempt As Integer = 1 To 1000
+                If h.Form.cmdCancel.Visible Then h.Click(h.Form.cmdCancel)
+                RollDeep(h, 0, 3)
+                Dim at As Integer = Enumerable.Range(1, 3).FirstOrDefault(Function(k) h.Back(k).StartsWith("Roll "))
+                If at > 0 AndAlso CInt(h.Back(at).Substring(5)) < 4 Then
+                    ' Power 5 adds 13 to the column.
+                    Assert.Equal("Distance 13", h.Back(at - 1))
+                    Return
+                End If
+            Next
+            Assert.Fail("no distance roll under 4")
         End Using
     End Sub
 
