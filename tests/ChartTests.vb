@@ -212,7 +212,7 @@ Public Class ChartTests
                 h.Pick(h.Form.optJump(0))
                 h.Click(h.Form.cmdJump)
                 ' Hold 5, jump 10, second base.
-                Dim roll As Integer = CInt(h.History().Last(Function(x) IsNumeric(x) AndAlso x <> "10"))
+                Dim roll As Integer = CInt(h.Back(1))
                 Dim result As String = Harness.Cascade(roll, "Pickoff?", (90, "Balk?"), (80, "Holds"), (64, "Jump -2"), (53, "Attempts"), (10, "E1?"))
                 If result = "Attempts" OrElse result = "Jump -2" Then
                     Assert.Equal(result, h.Back(0))
