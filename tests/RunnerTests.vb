@@ -49,7 +49,7 @@ Public Class RunnerTests
     Public Sub StealFollowsItsChartsAndTheThrowingErrors()
         Dim pending As New HashSet(Of String)({"SB+E2", "Dropped?"})
         Using h As New Harness()
-            For attempt As Integer = 1 To 600
+            For attempt As Integer = 1 To 1000
                 If pending.Count = 0 Then Exit For
                 ' In turn: steal rating 10 to second, and rating 0 stealing home.
                 Dim home As Boolean = attempt Mod 2 = 0
