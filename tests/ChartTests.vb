@@ -14,68 +14,67 @@ Public Class ChartTests
 
     <Fact>
     Public Sub BuntGivesTheTableResultAndEachFollowUp()
-        Dim pending As New HashSet(Of String)({"Beat Out?", "Lead Out?", "Error?", "Strikeout?", "Tough Play"})
         Using h As New Harness()
-            For attempt As Integer = 1 To 600
-                If pending.Count = 0 Then Exit For
-                h.OpenChart(1)
-                h.Pick(h.Form.Option1(2))
-                h.Pick(h.Form.optSurface(0))
-                Assert.True(h.Form.chkIFDefense(8).Checked)
-                ' Not bunting for a hit; the defence goes for the lead runner.
-                h.Reply("No", "Yes")
-                h.Click(h.Form.cmdRollBunt)
-                h.ClearReplies()
-                Dim fielder As String = h.Back(2)
-                Assert.Equal({"Catcher", "Catcher", "FirstBase", "FirstBase", "FirstBase", "ThirdBase", "ThirdBase", "ThirdBase", "Pitcher", "Pitcher"}(CInt(h.Back(3))), fielder)
-                ' Rating 3 drops to 2 when the catcher or pitcher fields; no box 1, 2, 3 or 6.
-                Dim battery As Boolean = fielder = "Catcher" OrElse fielder = "Pitcher"
-                Dim result As String = BuntOnGrass(CInt(h.Back(1)), If(battery, 2, 3))
-                Assert.Equal(result, h.Back(0))
-                If Not pending.Remove(result) Then
-                    h.Click(h.Form.cmdCancel)
-                    Continue For
-                End If
-                Select Case result
-                    Case "Beat Out?", "Lead Out?"
-                        If result = "Lead Out?" Then Assert.Equal("Do you want to try to get the lead runner? (Speed -4 if in)", h.Messages.Last())
-                        h.Pick(h.Form.optJump(3))
-                        h.Click(h.Form.cmdBuntSpeed)
-                        Dim speed As Integer = If(result = "Lead Out?" AndAlso battery, 3, 7)
-                        Dim outcomes = If(result = "Lead Out?", {"Lead Out", "All Safe!"}, {"Out at First", "Infield Single"})
-                        Assert.Equal(If(CInt(h.Back(1)) > speed, outcomes(0), outcomes(1)), h.Back(0))
-                    Case "Error?"
-                        h.Pick(h.Form.optError(5))
-                        h.Click(h.Form.cmdBuntError)
-                        Assert.Equal(If(CInt(h.Back(1)) >= 15, "Error", "Lead Runner"), h.Back(0))
-                    Case "Strikeout?"
-                        h.Pick(h.Form.optK9(2))
-                        h.Click(h.Form.cmdBuntStrikeout)
-                        Assert.Equal(Harness.Cascade(CInt(h.Back(1)), "SH", (85, "Miss"), (50, "K")), h.Back(0))
-                    Case "Tough Play"
-                        h.Pick(h.Form.optRange(3))
-                        h.Click(h.Form.cmdToughPlay)
-                        ' Row 3, or row 1 after the battery's penalty of 2.
-                        Dim row = If(battery, (11, 31), (31, 61))
-                        Assert.Equal(Harness.Cascade(CInt(h.Back(1)), "Lead Out", (row.Item2, "SH"), (row.Item1, "Infield Single")), h.Back(0))
-                End Select
-                h.Click(h.Form.cmdCancel)
-            Next
-            Assert.Empty(pending)
+            Dim battery As Boolean
+            h.PlayUntilSeen({"Beat Out?", "Lead Out?", "Error?", "Strikeout?", "Tough Play"}, 600,
+                Function(attempt)
+                    h.OpenChart(1)
+                    h.Pick(h.Form.Option1(2))
+                    h.Pick(h.Form.optSurface(0))
+                    Assert.True(h.Form.chkIFDefense(8).Checked)
+                    ' Not bunting for a hit; the defence goes for the lead runner.
+                    h.Reply("No", "Yes")
+                    h.Click(h.Form.cmdRollBunt)
+                    h.ClearReplies()
+                    Dim fielder As String = h.Back(2)
+                    Assert.Equal({"Catcher", "Catcher", "FirstBase", "FirstBase", "FirstBase", "ThirdBase", "ThirdBase", "ThirdBase", "Pitcher", "Pitcher"}(CInt(h.Back(3))), fielder)
+                    ' Rating 3 drops to 2 when the catcher or pitcher fields; no box 1, 2, 3 or 6.
+                    battery = fielder = "Catcher" OrElse fielder = "Pitcher"
+                    Dim result As String = BuntOnGrass(CInt(h.Back(1)), If(battery, 2, 3))
+                    Assert.Equal(result, h.Back(0))
+                    Return result
+                End Function,
+                Sub(result)
+                    Select Case result
+                        Case "Beat Out?", "Lead Out?"
+                            If result = "Lead Out?" Then Assert.Equal("Do you want to try to get the lead runner? (Speed -4 if in)", h.Messages.Last())
+                            h.Pick(h.Form.optJump(3))
+                            h.Click(h.Form.cmdBuntSpeed)
+                            Dim speed As Integer = If(result = "Lead Out?" AndAlso battery, 3, 7)
+                            Dim outcomes = If(result = "Lead Out?", {"Lead Out", "All Safe!"}, {"Out at First", "Infield Single"})
+                            Assert.Equal(If(CInt(h.Back(1)) > speed, outcomes(0), outcomes(1)), h.Back(0))
+                        Case "Error?"
+                            h.Pick(h.Form.optError(5))
+                            h.Click(h.Form.cmdBuntError)
+                            Assert.Equal(If(CInt(h.Back(1)) >= 15, "Error", "Lead Runner"), h.Back(0))
+                        Case "Strikeout?"
+                            h.Pick(h.Form.optK9(2))
+                            h.Click(h.Form.cmdBuntStrikeout)
+                            Assert.Equal(Harness.Cascade(CInt(h.Back(1)), "SH", (85, "Miss"), (50, "K")), h.Back(0))
+                        Case "Tough Play"
+                            h.Pick(h.Form.optRange(3))
+                            h.Click(h.Form.cmdToughPlay)
+                            ' Row 3, or row 1 after the battery's penalty of 2.
+                            Dim row = If(battery, (11, 31), (31, 61))
+                            Assert.Equal(Harness.Cascade(CInt(h.Back(1)), "Lead Out", (row.Item2, "SH"), (row.Item1, "Infield Single")), h.Back(0))
+                    End Select
+                End Sub)
         End Using
     End Sub
 
     <Fact>
     Public Sub ErrorLowersTheRatingForColdAndInAndReadsThePositionTable()
-        Dim pending As New HashSet(Of String)({"P", "2b", "RG P"})
         Using h As New Harness()
-            For attempt As Integer = 1 To 300
-                If pending.Count = 0 Then Exit For
-                h.OpenChart(4)
-                Dim position As String = h.Form.Text1.Text
-                Assert.Equal({"RG P", "P", "C", "1b", "2b", "3b", "SS", "LF", "CF", "RF"}(CInt(h.Back(1))), position)
-                If position = "RG P" Then Assert.Equal("Continue", h.Form.cmdCancel.Text)
-                If pending.Remove(position) AndAlso position <> "RG P" Then
+            h.PlayUntilSeen({"P", "2b", "RG P"}, 300,
+                Function(attempt)
+                    h.OpenChart(4)
+                    Dim position As String = h.Form.Text1.Text
+                    Assert.Equal({"RG P", "P", "C", "1b", "2b", "3b", "SS", "LF", "CF", "RF"}(CInt(h.Back(1))), position)
+                    If position = "RG P" Then Assert.Equal("Continue", h.Form.cmdCancel.Text)
+                    Return position
+                End Function,
+                Sub(position)
+                    If position = "RG P" Then Return
                     ' Rating 16, less 6 for Cold (pitcher) or for In (second base): 10.
                     h.Pick(h.Form.optError(4))
                     h.Form.chkError(0).Checked = False
@@ -88,10 +87,7 @@ Public Class ChartTests
                         Harness.Cascade(roll, "Popout", (90, "RG+"), (51, "E(1)"), (11, "E(2)")))
                     Assert.Equal(expected, h.Back(0))
                     Assert.Contains(expected, h.Form.lblCrazyPlay.Text)
-                End If
-                h.Click(h.Form.cmdCancel)
-            Next
-            Assert.Empty(pending)
+                End Sub)
         End Using
     End Sub
 
@@ -203,42 +199,38 @@ Public Class ChartTests
 
     <Fact>
     Public Sub JumpGivesHoldsOrItsFollowUps()
-        Dim pending As New HashSet(Of String)({"Balk?", "Pickoff?", "E1?", "Steal"})
         Using h As New Harness()
-            For attempt As Integer = 1 To 400
-                If pending.Count = 0 Then Exit For
-                h.OpenChart(7)
-                h.Pick(h.Form.Option1(0))
-                h.Pick(h.Form.optJump(0))
-                h.Click(h.Form.cmdJump)
-                ' Hold 5, jump 10, second base.
-                Dim roll As Integer = CInt(h.Back(1))
-                Dim result As String = Harness.Cascade(roll, "Pickoff?", (90, "Balk?"), (80, "Holds"), (64, "Jump -2"), (53, "Attempts"), (10, "E1?"))
-                If result = "Attempts" OrElse result = "Jump -2" Then
-                    Assert.Equal(result, h.Back(0))
-                    Assert.Equal("Stealing", h.Form.Text)
-                    Assert.True(h.Form.cmdStealing.Visible)
-                    result = "Steal"
-                ElseIf result = "E1?" Then
-                    Assert.Equal("You must select an Error rating", h.Messages.Last())
-                    h.Pick(h.Form.optError(10))
-                    h.Click(h.Form.cmdJumpError)
-                    Assert.Equal(If(CInt(h.Back(1)) > 10, "E1 + Choice", "Holds"), h.Back(0))
-                ElseIf result <> "Holds" Then
-                    Dim balk As Boolean = result = "Balk?"
-                    Assert.Equal(If(balk, "You must select a balk rating", "You must select a pickoff rating"), h.Messages.Last())
+            h.PlayUntilSeen({"Balk?", "Pickoff?", "E1?", "Steal"}, 400,
+                Function(attempt)
+                    h.OpenChart(7)
                     h.Pick(h.Form.Option1(0))
-                    h.Click(If(balk, h.Form.cmdBalk, h.Form.cmdPickoff))
-                    ' Rating 5: a balk only on 0, a pickoff under 9.
-                    Dim second As Integer = CInt(h.Back(1))
-                    Assert.Equal(If(balk, If(second = 0, "Balk", "Holds"), If(second < 9, "Pickoff", "Holds")), h.Back(0))
-                Else
-                    Assert.Equal("Holds", h.Back(0))
-                End If
-                pending.Remove(result)
-                h.Click(h.Form.cmdCancel)
-            Next
-            Assert.Empty(pending)
+                    h.Pick(h.Form.optJump(0))
+                    h.Click(h.Form.cmdJump)
+                    ' Hold 5, jump 10, second base.
+                    Dim result As String = Harness.Cascade(CInt(h.Back(1)), "Pickoff?", (90, "Balk?"), (80, "Holds"), (64, "Jump -2"), (53, "Attempts"), (10, "E1?"))
+                    If result = "Attempts" OrElse result = "Jump -2" Then
+                        Assert.Equal(result, h.Back(0))
+                        Assert.Equal("Stealing", h.Form.Text)
+                        Assert.True(h.Form.cmdStealing.Visible)
+                        Return "Steal"
+                    ElseIf result = "E1?" Then
+                        Assert.Equal("You must select an Error rating", h.Messages.Last())
+                        h.Pick(h.Form.optError(10))
+                        h.Click(h.Form.cmdJumpError)
+                        Assert.Equal(If(CInt(h.Back(1)) > 10, "E1 + Choice", "Holds"), h.Back(0))
+                    ElseIf result <> "Holds" Then
+                        Dim balk As Boolean = result = "Balk?"
+                        Assert.Equal(If(balk, "You must select a balk rating", "You must select a pickoff rating"), h.Messages.Last())
+                        h.Pick(h.Form.Option1(0))
+                        h.Click(If(balk, h.Form.cmdBalk, h.Form.cmdPickoff))
+                        ' Rating 5: a balk only on 0, a pickoff under 9.
+                        Dim second As Integer = CInt(h.Back(1))
+                        Assert.Equal(If(balk, If(second = 0, "Balk", "Holds"), If(second < 9, "Pickoff", "Holds")), h.Back(0))
+                    Else
+                        Assert.Equal("Holds", h.Back(0))
+                    End If
+                    Return result
+                End Function)
         End Using
     End Sub
 

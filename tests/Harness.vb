@@ -86,6 +86,20 @@ Friend Class Harness
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Plays a chart again and again until each outcome named has come up once: play
+    ''' rolls (given the try's number) and returns the outcome, followUp runs on the first of each,
+    ''' and Cancel puts the chart menu back after every try.</summary>
+    Public Sub PlayUntilSeen(outcomes As String(), tries As Integer, play As Func(Of Integer, String), Optional followUp As Action(Of String) = Nothing)
+        Dim pending As New HashSet(Of String)(outcomes)
+        For attempt As Integer = 1 To tries
+            If pending.Count = 0 Then Exit For
+            Dim outcome As String = play(attempt)
+            If pending.Remove(outcome) AndAlso followUp IsNot Nothing Then followUp(outcome)
+            Click(Form.cmdCancel)
+        Next
+        Assert.Empty(pending)
+    End Sub
+
     ''' <summary>Select Season with the year typed into its prompt.</summary>
     Public Sub SelectSeason(Optional year As String = "2004")
         Reply(year)

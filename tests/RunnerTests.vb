@@ -47,55 +47,54 @@ Public Class RunnerTests
 
     <Fact>
     Public Sub StealFollowsItsChartsAndTheThrowingErrors()
-        Dim pending As New HashSet(Of String)({"SB+E2", "Dropped?"})
         Using h As New Harness()
-            For attempt As Integer = 1 To 1000
-                If pending.Count = 0 Then Exit For
-                ' In turn: steal rating 10 to second, and rating 0 stealing home.
-                Dim home As Boolean = attempt Mod 2 = 0
-                h.OpenChart(10)
-                h.Pick(h.Form.optJump(If(home, 10S, 0S)))
-                If home Then h.Pick(h.Form.optTime(1))
-                h.Click(h.Form.cmdStealing)
-                Dim first As Integer = If(h.Back(2) = "Blown Call", 3, If(h.Back(1) = "Collision", 2, 1))
-                Dim roll As Integer = CInt(h.Back(first))
-                Dim result As String = If(home,
-                    Harness.Cascade(roll, "CS", (17, "Rundown"), (9, "Dropped?"), (6, "SB"), (6, "Collision"), (1, "Blown Call")),
-                    Harness.Cascade(roll, "CS", (94, "Rundown"), (92, "Dropped?"), (91, "SB+E2"), (78, "SB"), (3, "Collision"), (1, "Blown Call")))
-                Assert.Equal(If(result = "SB+E2", "SB + E2?", result), h.Back(first - 1))
-                If result = "Collision" Then Assert.Equal("SB", h.Back(0))
-                If result = "Blown Call" Then Assert.Equal(If(CInt(h.Back(1)) < 5, "SB", "CS"), h.Back(0))
-                If pending.Remove(result) Then
+            h.PlayUntilSeen({"SB+E2", "Dropped?"}, 1000,
+                Function(attempt)
+                    ' In turn: steal rating 10 to second, and rating 0 stealing home.
+                    Dim home As Boolean = attempt Mod 2 = 0
+                    h.OpenChart(10)
+                    h.Pick(h.Form.optJump(If(home, 10S, 0S)))
+                    If home Then h.Pick(h.Form.optTime(1))
+                    h.Click(h.Form.cmdStealing)
+                    Dim first As Integer = If(h.Back(2) = "Blown Call", 3, If(h.Back(1) = "Collision", 2, 1))
+                    Dim roll As Integer = CInt(h.Back(first))
+                    Dim result As String = If(home,
+                        Harness.Cascade(roll, "CS", (17, "Rundown"), (9, "Dropped?"), (6, "SB"), (6, "Collision"), (1, "Blown Call")),
+                        Harness.Cascade(roll, "CS", (94, "Rundown"), (92, "Dropped?"), (91, "SB+E2"), (78, "SB"), (3, "Collision"), (1, "Blown Call")))
+                    Assert.Equal(If(result = "SB+E2", "SB + E2?", result), h.Back(first - 1))
+                    If result = "Collision" Then Assert.Equal("SB", h.Back(0))
+                    If result = "Blown Call" Then Assert.Equal(If(CInt(h.Back(1)) < 5, "SB", "CS"), h.Back(0))
+                    Return result
+                End Function,
+                Sub(result)
                     h.Pick(h.Form.optError(10))
                     h.Click(h.Form.cmdStealError)
                     Dim wild As Boolean = CInt(h.Back(1)) > 10
                     Assert.Equal(If(result = "SB+E2", If(wild, "SB+E2", "SB"), If(wild, "Error", "CS")), h.Back(0))
-                End If
-                h.Click(h.Form.cmdCancel)
-            Next
-            Assert.Empty(pending)
+                End Sub)
         End Using
     End Sub
 
     <Fact>
     Public Sub SendingRunnersFollowsTheSpeedAndItsFollowUps()
-        Dim pending As New HashSet(Of String)({"Error?", "Collision!"})
         Using h As New Harness()
-            For attempt As Integer = 1 To 400
-                If pending.Count = 0 Then Exit For
-                h.OpenChart(9)
-                h.Pick(h.Form.optJump(6))
-                h.Click(h.Form.cmdRunners)
-                ' Speed 6 on a 1-20 roll.
-                Dim result As String = Harness.Cascade(CInt(h.Back(1)), "Out", (17, "Out +"), (14, "Unusual Play"), (13, "Error?"), (12, "Collision!"), (11, "Safe"), (4, "Safe (Adv?)"), (2, "Safe +"))
-                If h.Back(2) <> "Unusual Play" AndAlso h.Back(4) <> "Unusual Play" Then
-                    Assert.Equal(result, h.Back(0))
-                    Assert.StartsWith(result, h.Form.lblCrazyPlay.Text)
-                Else
-                    Assert.Contains("Unusual Play", h.History())
-                End If
-                If pending.Remove(h.Back(0)) Then
-                    If h.Back(0) = "Error?" Then
+            h.PlayUntilSeen({"Error?", "Collision!"}, 400,
+                Function(attempt)
+                    h.OpenChart(9)
+                    h.Pick(h.Form.optJump(6))
+                    h.Click(h.Form.cmdRunners)
+                    ' Speed 6 on a 1-20 roll.
+                    Dim result As String = Harness.Cascade(CInt(h.Back(1)), "Out", (17, "Out +"), (14, "Unusual Play"), (13, "Error?"), (12, "Collision!"), (11, "Safe"), (4, "Safe (Adv?)"), (2, "Safe +"))
+                    If h.Back(2) <> "Unusual Play" AndAlso h.Back(4) <> "Unusual Play" Then
+                        Assert.Equal(result, h.Back(0))
+                        Assert.StartsWith(result, h.Form.lblCrazyPlay.Text)
+                    Else
+                        Assert.Contains("Unusual Play", h.History())
+                    End If
+                    Return h.Back(0)
+                End Function,
+                Sub(result)
+                    If result = "Error?" Then
                         h.Pick(h.Form.optError(10))
                         h.Click(h.Form.cmdRunError)
                         Assert.Equal(If(CInt(h.Back(1)) > 10, "Wild Throw", "Throw Late"), h.Back(0))
@@ -104,10 +103,7 @@ Public Class RunnerTests
                         h.Click(h.Form.cmdCollision)
                         Assert.Equal(If(CInt(h.Back(1)) < 12, "Safe", "Out"), h.Back(0))
                     End If
-                End If
-                h.Click(h.Form.cmdCancel)
-            Next
-            Assert.Empty(pending)
+                End Sub)
         End Using
     End Sub
 End Class
