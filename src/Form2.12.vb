@@ -591,11 +591,11 @@ Partial Friend Class Form2
             For intCounter = 0 To 19
                 optError(intCounter).Visible = False
             Next intCounter
-            lblCrazyPlay.Font = VB6.FontChangeName(lblCrazyPlay.Font, CStr(10))
+            lblCrazyPlay.Font = VB6.FontChangeSize(lblCrazyPlay.Font, 10)
         End If
 		' The label gets the full text, with a description where one exists, while Text1 keeps
-		' only the short code.
+		' only the short code. RG+ keeps the smaller size set above for its long text.
 		lblCrazyPlay.Text = strDirect
-		lblCrazyPlay.Font = VB6.FontChangeName(lblCrazyPlay.Font, CStr(12))
+		If Text1.Text <> "RG+" Then lblCrazyPlay.Font = VB6.FontChangeSize(lblCrazyPlay.Font, 12)
     End Function
 End Class

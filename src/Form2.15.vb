@@ -327,6 +327,7 @@ If intStyle < arrDeep(intPos) Then
             Else
                 strDirect = strDirect & "Single, you can stretch into a double.  "
 
+                If intPos = 5 Or intPos = 6 Then strDirect = strDirect & "RF"
                 If intPos = 2 Or intPos = 3 Or intPos = 4 Then strDirect = strDirect & "CF"
                 If intPos = 0 Or intPos = 1 Then strDirect = strDirect & "LF"
                 strDirect = strDirect & " fields ball.  "

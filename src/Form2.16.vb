@@ -104,7 +104,7 @@ Partial Class Form2
 			If (intRolls < 11 And intCounter = 5) Or (intRolls < 20 And intCounter = 4) Or (intRolls < 29 And intCounter = 3) Or (intRolls < 38 And intCounter = 2) Or (intRolls < 47 And intCounter = 1) Then strAddText = "Error?"
 			If (intRolls < 6 And intCounter = 5) Or (intRolls < 15 And intCounter = 4) Or (intRolls < 24 And intCounter = 3) Or (intRolls < 33 And intCounter = 2) Or (intRolls < 42 And intCounter = 1) Then strAddText = "Lead Runner"
 			If (intRolls < 2 And intCounter = 5) Or (intRolls < 4 And intCounter = 4) Or (intRolls < 6 And intCounter = 3) Or (intRolls < 8 And intCounter = 2) Or (intRolls < 10 And intCounter = 1) Then strAddText = "Popout"
-			If (intRolls < 1 And intCounter = 5) Or (intRolls < 2 And intCounter = 4) Or (intRolls < 3 And intCounter = 3) Or (intRolls < 4 And intCounter = 2) Or (intRolls < 15 And intCounter = 1) Then strAddText = "DP?"
+			If (intRolls < 1 And intCounter = 5) Or (intRolls < 2 And intCounter = 4) Or (intRolls < 3 And intCounter = 3) Or (intRolls < 4 And intCounter = 2) Or (intRolls < 5 And intCounter = 1) Then strAddText = "DP?"
 		End If
 		
 		Text1.Text = strAddText

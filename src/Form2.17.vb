@@ -51,7 +51,7 @@ Partial Friend Class Form2
 			chkOFin.Visible = True
 			chkOFin.Text = "Squeeze Play"
 			chkOFin.CheckState = System.Windows.Forms.CheckState.Unchecked
-			Label1.Font = VB6.FontChangeName(Label1.Font, CStr(10))
+			Label1.Font = VB6.FontChangeSize(Label1.Font, 10)
 			
 			Label1.Text = "Select Bunting Rating, Playing Field, Defense, and Roll Dice"
 			

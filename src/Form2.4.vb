@@ -82,13 +82,12 @@ Partial Friend Class Form2
             intRolls = MsgBox("Do you want to go to the Sending Runners? chart for another runner?", MsgBoxStyle.YesNo, "Defensive Manager's Choice")
             If intRolls <> 6 Then
                 lblCrazyPlay.Text = lblCrazyPlay.Text & Chr(13)
-                Text1.Text = RandomNumber(99, 0)
+                Text1.Text = RandomNumber(10, 1)
                 intRolls = Text1.Text
                 If chkDiceRolls.CheckState = System.Windows.Forms.CheckState.Checked Then
                     IncrementDiceRolls()
                 End If
-                ' The second roll uses the wider range but is still compared against the same
-                ' intStyle.
+                ' The second roll is also 1 to 10 against the same intStyle.
                 If intRolls > intStyle Then
                     lblCrazyPlay.Text = lblCrazyPlay.Text & "Runner is out, other runners hold."
                 Else

@@ -87,7 +87,7 @@ Partial Friend Class Form2
             If intStyle = 6 And intRolls < 60 Then strAddText = "Jump -2"
             If intStyle = 7 And intRolls < 67 Then strAddText = "Jump -2"
             If intStyle = 8 And intRolls < 74 Then strAddText = "Jump -2"
-            If intStyle = 9 And intRolls < 80 Then strAddText = "Jump -2"
+            If intStyle = 9 And intRolls < 81 Then strAddText = "Jump -2"
             If intStyle = 10 And intRolls < 80 Then strAddText = "Jump -2"
             If intStyle = 1 And intRolls < 19 Then strAddText = "Attempts"
             If intStyle = 2 And intRolls < 25 Then strAddText = "Attempts"

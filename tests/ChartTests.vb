@@ -9,7 +9,7 @@ Public Class ChartTests
             ({0, 82, 80, 78, 76, 74}(c), "Lead Out?"), ({0, 75, 73, 71, 69, 67}(c), "SH"),
             ({0, 61, 50, 39, 28, 17}(c), "Strikeout?"), ({0, 47, 38, 29, 20, 11}(c), "Error?"),
             ({0, 42, 33, 24, 15, 6}(c), "Lead Runner"), ({0, 10, 8, 6, 4, 2}(c), "Popout"),
-            ({0, 15, 4, 3, 2, 1}(c), "DP?"))
+            ({0, 5, 4, 3, 2, 1}(c), "DP?"))
     End Function
 
     <Fact>
@@ -59,6 +59,19 @@ Public Class ChartTests
                             Assert.Equal(Harness.Cascade(CInt(h.Back(1)), "Lead Out", (row.Item2, "SH"), (row.Item1, "Infield Single")), h.Back(0))
                     End Select
                 End Sub)
+            ' Rating 1 stays 1 whoever fields: rolls 5 to 9 are Popout, not DP?.
+            h.PlayUntilSeen({"Popout"}, 400,
+                Function(attempt)
+                    h.OpenChart(1)
+                    h.Pick(h.Form.Option1(4))
+                    h.Pick(h.Form.optSurface(0))
+                    h.Reply("No", "Yes")
+                    h.Click(h.Form.cmdRollBunt)
+                    h.ClearReplies()
+                    Dim roll As Integer = CInt(h.Back(1))
+                    Assert.Equal(BuntOnGrass(roll, 1), h.Back(0))
+                    Return If(roll >= 5 AndAlso roll < 10, h.Back(0), "")
+                End Function)
         End Using
     End Sub
 

@@ -33,15 +33,17 @@ Public Class RunnerTests
     <Fact>
     Public Sub RundownNoRollsAgainForTheRunner()
         Using h As New Harness()
-            StealUntilRundown(h)
-            h.Pick(h.Form.optJump(0))
-            h.Reply("No")
-            h.Click(h.Form.cmdRundown)
-            ' Speed 10: the 1-10 roll keeps him in the rundown; the 0-99 roll decides.
-            Assert.InRange(CInt(h.Back(1)), 1, 10)
-            Dim roll As Integer = CInt(h.Back(0))
-            Assert.EndsWith(If(roll > 10, "Runner is out, other runners hold.", "Runner is safe, other runners hold."), h.Form.lblCrazyPlay.Text)
-            Assert.StartsWith("Runner stays in rundown", h.Form.lblCrazyPlay.Text)
+            For attempt As Integer = 1 To 3
+                If attempt > 1 Then h.Click(h.Form.cmdCancel)
+                StealUntilRundown(h)
+                h.Pick(h.Form.optJump(0))
+                h.Reply("No")
+                h.Click(h.Form.cmdRundown)
+                ' Speed 10: neither 1-10 roll beats it, so he stays in the rundown and is safe.
+                Assert.InRange(CInt(h.Back(1)), 1, 10)
+                Assert.InRange(CInt(h.Back(0)), 1, 10)
+                Assert.Equal("Runner stays in rundown, other runners may advance." & Chr(13) & "Runner is safe, other runners hold.", h.Form.lblCrazyPlay.Text)
+            Next
         End Using
     End Sub
 

@@ -1,6 +1,6 @@
 ' Stand-in for the VB6 compatibility library (Microsoft.VisualBasic.Compatibility.VB6), which
 ' Mono does not have and no package serves. It holds only the members that TalvoRio calls:
-' control arrays kept by index that raise one event for all their members, FontChangeName and
+' control arrays kept by index that raise one event for all their members, FontChangeSize and
 ' TwipsToPixelsY.
 Imports System.Collections.Generic
 Imports System.ComponentModel
@@ -10,8 +10,8 @@ Imports System.Windows.Forms
 Namespace Microsoft.VisualBasic.Compatibility.VB6
 
     Public Module Support
-        Public Function FontChangeName(ByVal CurrentFont As Font, ByVal Name As String) As Font
-            Return New Font(Name, CurrentFont.Size, CurrentFont.Style)
+        Public Function FontChangeSize(ByVal CurrentFont As Font, ByVal Size As Single) As Font
+            Return New Font(CurrentFont.Name, Size, CurrentFont.Style)
         End Function
 
         Public Function TwipsToPixelsY(ByVal Y As Double) As Double
