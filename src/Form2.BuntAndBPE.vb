@@ -1,7 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports VB = Microsoft.VisualBasic
-Imports Microsoft.VisualBasic.Compatibility
 Partial Class Form2
 	Inherits System.Windows.Forms.Form
 

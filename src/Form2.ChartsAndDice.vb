@@ -647,8 +647,6 @@ Partial Friend Class Form2
 		' CheckedChanged fires for both the button being cleared and the one being set, so only
 		' the newly checked button acts. The late-bound Checked relies on Option Strict Off.
 		If eventSender.Checked Then
-			Dim Index As Short = OptBatting.GetIndex(eventSender)
-			
 			SelectBattingStyle()
 			
 		End If

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports VB = Microsoft.VisualBasic
-Imports System.Runtime.InteropServices.Marshal
 Partial Friend Class Form2
 	Inherits System.Windows.Forms.Form
 #Region "Vars"

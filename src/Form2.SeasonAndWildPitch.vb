@@ -2,9 +2,6 @@ Option Explicit On
 Partial Friend Class Form2
     Inherits System.Windows.Forms.Form
 
-#Region "Windows Form Designer generated code "
-#End Region 
-
     Public Function WPResult()
 
         cmdWildPitch.Visible = False

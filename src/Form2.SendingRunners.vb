@@ -1,5 +1,3 @@
-Imports Microsoft.VisualBasic.Compatibility
-
 Partial Friend Class Form2
 	Inherits System.Windows.Forms.Form
 
