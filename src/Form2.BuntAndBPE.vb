@@ -160,17 +160,17 @@ Partial Class Form2
 			cmdBuntStrikeout.Visible = True
 		End If
 		
-		' MsgBox returns 6 for Yes. The answers can change strAddText to "Beat Out?" or "SH".
+		' The answers can change strAddText to "Beat Out?" or "SH".
 		' Those blocks come after this one, so the new value is handled in the same call; moving
 		' them above would drop it.
 		If strAddText = "Lead Out?" Then 'Runner on second bunting
 			fraCrazyPlay.Text = strAddText
 			' From here intRolls holds the MsgBox answer, not a roll.
 			intRolls = MsgBox("Are you bunting for a hit?", MsgBoxStyle.YesNo, "Lead Out?")
-			If intRolls = 6 Then strAddText = "Beat Out?"
+			If intRolls = MsgBoxResult.Yes Then strAddText = "Beat Out?"
 			If strAddText = "Lead Out?" Then 'Bunting for a hit was not chosen
 				intRolls = MsgBox("Do you want to try to get the lead runner? (Speed -4 if in)", MsgBoxStyle.YesNo, "Defensive Manager") 'Going for the lead runner
-				If intRolls <> 6 Then strAddText = "SH"
+				If intRolls <> MsgBoxResult.Yes Then strAddText = "SH"
 				If strAddText = "Lead Out?" Then 'Trying to get the lead runner going
 					cmdBuntSpeed.Visible = True
 					fraJump.Visible = True

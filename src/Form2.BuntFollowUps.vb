@@ -218,10 +218,10 @@ Partial Friend Class Form2
             lblCrazyPlay.Text = "SH - Sacrifice.  Batter out at first, other runners advance one base."
         End If
         If strAddText = "Miss" Then
-            lblCrazyPlay.Text = "Miss - Batter misses pitch, runners hold." & Chr(13) & "Suicide Squeeze - Runner must attempt to steal home."
+            lblCrazyPlay.Text = "Miss - Batter misses pitch, runners hold." & vbCr & "Suicide Squeeze - Runner must attempt to steal home."
         End If
         If strAddText = "K" Then
-            lblCrazyPlay.Text = "K - Batter strikes out, runners hold." & Chr(13) & "Suicide Squeeze - Runner must attempt to steal home."
+            lblCrazyPlay.Text = "K - Batter strikes out, runners hold." & vbCr & "Suicide Squeeze - Runner must attempt to steal home."
         End If
         cmdCancel.Text = "&Continue"
         Label1.Text = "ELRIRA Assistant Program " & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Revision & " www.dice-helper.example " & Chr(169) & "2008-2020"

@@ -309,7 +309,7 @@ Partial Friend Class Form2
 			Me.Text = "Sending Runners?"
 			fraCrazyPlay.Text = "Sending Runners?"
 			fraCrazyPlay.Visible = True
-			lblCrazyPlay.Text = "Runner trying for 3rd on hit to OF: -2 lf or lfl, +2 rf or rfl" & Chr(13) & "Hit and Run +5" & Chr(13) & "Infield In throwing to home -5" & Chr(13) & Chr(13) & Chr(13) & Chr(13) & Chr(13) & Chr(13) & "Two outs +2 (Ignore on Hit and Run)"
+			lblCrazyPlay.Text = "Runner trying for 3rd on hit to OF: -2 lf or lfl, +2 rf or rfl" & vbCr & "Hit and Run +5" & vbCr & "Infield In throwing to home -5" & vbCr & vbCr & vbCr & vbCr & vbCr & vbCr & "Two outs +2 (Ignore on Hit and Run)"
 			lblCrazyPlay.Visible = True
 			
 			fraJump.Visible = True
@@ -343,9 +343,9 @@ Partial Friend Class Form2
 			Me.Text = "Stealing"
 			fraCrazyPlay.Visible = True
 			fraCrazyPlay.Text = "Stealing Adjustments"
-			lblCrazyPlay.Text = "Catcher's Arm" & Chr(13) & "Pitcher's Steal Rating"
+			lblCrazyPlay.Text = "Catcher's Arm" & vbCr & "Pitcher's Steal Rating"
 			fraAdjust.Visible = True
-			lblAdjust.Text = "Turf  +1 to Steal" & Chr(13) & "Hit and Run  -3 Stealing" & Chr(13) & "Not Held  +2 Stealing"
+			lblAdjust.Text = "Turf  +1 to Steal" & vbCr & "Hit and Run  -3 Stealing" & vbCr & "Not Held  +2 Stealing"
 			lblAdjust.Visible = True
 			lblCrazyPlay.Visible = True
 			fraJump.Visible = True

@@ -344,8 +344,7 @@ Partial Friend Class Form2
 		
 		If optBallpark(intBallpark).Text = "Chicago NL" Then
 			intRolls = MsgBox("Is it a warm or hot day?", MsgBoxStyle.YesNo, "Weather")
-			' 6 is the value MsgBox returns for Yes.
-			If intRolls = 6 Then intWind = intWind + 2
+			If intRolls = MsgBoxResult.Yes Then intWind = intWind + 2
 		End If
 		
 		If optBallpark(intBallpark).Text = "Boston" Then

@@ -10,7 +10,7 @@ Partial Friend Class Form2
         ' The roll is read back from the label text, so the label and intRolls hold the same
         ' number.
         intRolls = Text1.Text
-        If chkDiceRolls.CheckState = 1 Then IncrementDiceRolls()
+        If chkDiceRolls.CheckState = CheckState.Checked Then IncrementDiceRolls()
         Label1.Text = "ELRIRA Assistant Program " & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Revision & " www.dicegame-site.example " & Chr(169) & "2008-2020"
         lblCrazyPlay.Text = ""
         ' BLK+ is the fallback when no band matches: a roll above the BLK limit, an intCounter
@@ -54,7 +54,7 @@ Partial Friend Class Form2
         Text1.Text = strAddText
         IncrementDiceRolls()
         fraCrazyPlay.Text = "WP/PB"
-        If chkHitRun.CheckState = 0 Then
+        If chkHitRun.CheckState = CheckState.Unchecked Then
             If strAddText = "WP+" Then
                 fraPB.Visible = False
                 fraBuntRating.Visible = False
@@ -189,8 +189,8 @@ Partial Friend Class Form2
         ' 35 gives Lead Out.
         If intPos = 2 Or intPos = 1 Then intRolls = intRolls - 2 - intBallpark
         ' First and third base take the same penalty only when defensive box 1, 2 or 6 is checked.
-        If intPos = 3 AndAlso (chkIFDefense(1).CheckState = 1 Or chkIFDefense(2).CheckState = 1 Or chkIFDefense(6).CheckState = 1) Then intRolls = intRolls - 2 - intBallpark
-        If intPos = 5 AndAlso (chkIFDefense(1).CheckState = 1 Or chkIFDefense(2).CheckState = 1 Or chkIFDefense(6).CheckState = 1) Then intRolls = intRolls - 2 - intBallpark
+        If intPos = 3 AndAlso (chkIFDefense(1).CheckState = CheckState.Checked Or chkIFDefense(2).CheckState = CheckState.Checked Or chkIFDefense(6).CheckState = CheckState.Checked) Then intRolls = intRolls - 2 - intBallpark
+        If intPos = 5 AndAlso (chkIFDefense(1).CheckState = CheckState.Checked Or chkIFDefense(2).CheckState = CheckState.Checked Or chkIFDefense(6).CheckState = CheckState.Checked) Then intRolls = intRolls - 2 - intBallpark
         ' Rows below -1 do not exist, so larger penalties are capped. A value above 6 matches no
         ' row and always ends in Lead Out.
         If intRolls < -1 Then intRolls = -1
@@ -198,7 +198,7 @@ Partial Friend Class Form2
         ' intCounter is reused here to hold the roll, so after a tough play it no longer holds the
         ' row that WPResult reads.
         intCounter = Text1.Text
-        If chkDiceRolls.CheckState = 1 Then IncrementDiceRolls()
+        If chkDiceRolls.CheckState = CheckState.Checked Then IncrementDiceRolls()
         ' In every row the single band starts at 0 and the SH band starts where the single band
         ' stops. In row 6 the SH band runs to 99, so Lead Out cannot occur there.
         If (intRolls = -1 And intCounter < 2) Or (intRolls = 0 And intCounter < 6) Or (intRolls = 1 And intCounter < 11) Or (intRolls = 2 And intCounter < 21) Or (intRolls = 3 And intCounter < 31) Or (intRolls = 4 And intCounter < 41) Or (intRolls = 5 And intCounter < 51) Or (intRolls = 6 And intCounter < 61) Then

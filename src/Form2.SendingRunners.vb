@@ -199,8 +199,8 @@ Partial Friend Class Form2
 		intRolls = CShort(Text1.Text)
         ' The raw roll is counted only when chkDiceRolls is checked. The result text below is
         ' always counted.
-        If chkDiceRolls.CheckState = 1 Then IncrementDiceRolls()
-        lblCrazyPlay.Text = Chr(13) & Chr(13) & Chr(13) & Chr(13) & Chr(13)
+        If chkDiceRolls.CheckState = CheckState.Checked Then IncrementDiceRolls()
+        lblCrazyPlay.Text = vbCr & vbCr & vbCr & vbCr & vbCr
         ' The comparison is strictly greater-than, so a roll equal to the rating is still an
         ' accurate but late throw.
         If intRolls > intWind Then
@@ -292,7 +292,7 @@ Partial Friend Class Form2
         lblCrazyPlay.Text = ""
         Text1.Text = CStr(RandomNumber(20, 1))
         intRolls = CShort(Text1.Text)
-        If chkDiceRolls.CheckState = 1 Then IncrementDiceRolls()
+        If chkDiceRolls.CheckState = CheckState.Checked Then IncrementDiceRolls()
         strAddText = "Out"
 
         ' Each rule below sets strAddText only when its roll threshold is met, and later rules use
@@ -328,7 +328,7 @@ Partial Friend Class Form2
         If strAddText = "Unusual Play" Then
             Text1.Text = CStr(RandomNumber(9, 0))
             intRolls = CShort(Text1.Text)
-            If chkDiceRolls.CheckState = 1 Then IncrementDiceRolls()
+            If chkDiceRolls.CheckState = CheckState.Checked Then IncrementDiceRolls()
 
             strAddText = "Collision!"
             If intRolls < 7 Then strAddText = "Blown Call"
@@ -346,7 +346,7 @@ Partial Friend Class Form2
         If strAddText = "Blown Call" Or strAddText = "Hard Slide" Then
             Text1.Text = CStr(RandomNumber(9, 0))
             intRolls = CShort(Text1.Text)
-            If chkDiceRolls.CheckState = 1 Then IncrementDiceRolls()
+            If chkDiceRolls.CheckState = CheckState.Checked Then IncrementDiceRolls()
 
             If intRolls < 5 Then
                 Text1.Text = "Safe!"
@@ -410,7 +410,7 @@ Partial Friend Class Form2
                 optRange(intCounter).Checked = False
                 optRange(intCounter).Visible = True
             Next intCounter
-            lblCrazyPlay.Text = Chr(13) & Chr(13) & Chr(13) & Chr(13) & Chr(13) & "Enter Range Rating for Collision"
+            lblCrazyPlay.Text = vbCr & vbCr & vbCr & vbCr & vbCr & "Enter Range Rating for Collision"
             cmdCollision.Visible = True
         End If
 

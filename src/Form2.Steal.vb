@@ -77,11 +77,11 @@ Partial Friend Class Form2
             lblCrazyPlay.Text = lblCrazyPlay.Text & "Runner is out, other runners hold."
         Else
             lblCrazyPlay.Text = lblCrazyPlay.Text & "Runner stays in rundown, other runners may advance."
-            ' intRolls now holds the MsgBox result, where 6 is Yes. Yes hands over to the chart
+            ' intRolls now holds the MsgBox result. Yes hands over to the chart
             ' handler, and No rolls a new runner here.
             intRolls = MsgBox("Do you want to go to the Sending Runners? chart for another runner?", MsgBoxStyle.YesNo, "Defensive Manager's Choice")
-            If intRolls <> 6 Then
-                lblCrazyPlay.Text = lblCrazyPlay.Text & Chr(13)
+            If intRolls <> MsgBoxResult.Yes Then
+                lblCrazyPlay.Text = lblCrazyPlay.Text & vbCr
                 Text1.Text = RandomNumber(10, 1)
                 intRolls = Text1.Text
                 If chkDiceRolls.CheckState = System.Windows.Forms.CheckState.Checked Then
@@ -111,7 +111,7 @@ Partial Friend Class Form2
         If chkDiceRolls.CheckState = System.Windows.Forms.CheckState.Checked Then
             IncrementDiceRolls()
         End If
-        lblCrazyPlay.Text = Chr(13) & Chr(13) & Chr(13) & Chr(13) & Chr(13)
+        lblCrazyPlay.Text = vbCr & vbCr & vbCr & vbCr & vbCr
         ' intStyle is reduced in place and not restored, so running this again with the box
         ' checked subtracts another 6.
         If chkError(0).CheckState = System.Windows.Forms.CheckState.Checked Then intStyle = intStyle - 6
@@ -206,7 +206,7 @@ Partial Friend Class Form2
             fraJump.Visible = False
             fraCrazyPlay.Visible = True
             fraCrazyPlay.Text = "Blown Call"
-            strAddText = strAddText & Chr(13) & "Umpire blows call!" & Chr(13)
+            strAddText = strAddText & vbCr & "Umpire blows call!" & vbCr
             Text1.Text = RandomNumber(9, 0)
             intRolls = Text1.Text
             If chkDiceRolls.CheckState = System.Windows.Forms.CheckState.Checked Then
@@ -232,7 +232,7 @@ Partial Friend Class Form2
             fraJump.Visible = False
             fraCrazyPlay.Visible = True
             fraCrazyPlay.Text = "Hard Slide"
-            strAddText = strAddText & Chr(13) & "Fight erupts!" & Chr(13)
+            strAddText = strAddText & vbCr & "Fight erupts!" & vbCr
             Text1.Text = RandomNumber(9, 0)
             intRolls = Text1.Text
             If chkDiceRolls.CheckState = System.Windows.Forms.CheckState.Checked Then
@@ -339,7 +339,7 @@ Partial Friend Class Form2
         If chkDiceRolls.CheckState = System.Windows.Forms.CheckState.Checked Then
             IncrementDiceRolls()
         End If
-        strAddText = Chr(13) & Chr(13) & Chr(13) & Chr(13) & Chr(13)
+        strAddText = vbCr & vbCr & vbCr & vbCr & vbCr
         ' The two tests split the rolls with nothing left over: above intStyle is E1 and anything
         ' else holds.
         If intRolls > intStyle Then
