@@ -14,7 +14,7 @@ Partial Friend Class Form2
         ' chart's inputs stay on the form.
         Do Until intCounter > 13
             cmdChart(intCounter).Visible = False
-            intCounter = intCounter + CShort(1)
+            intCounter = intCounter + 1
         Loop
         cmdThree.Visible = False
 		cmdTwo.Visible = False
@@ -264,16 +264,16 @@ Partial Friend Class Form2
 			Next 
 			' Jump captions run downward, so optJump(i) shows 10 - i; for example, optJump(3)
 			' shows 7.
-			optJump(0).Text = CStr(10)
-			optJump(1).Text = CStr(9)
-			optJump(2).Text = CStr(8)
-			optJump(3).Text = CStr(7)
-			optJump(4).Text = CStr(6)
-			optJump(5).Text = CStr(5)
-			optJump(6).Text = CStr(4)
-			optJump(7).Text = CStr(3)
-			optJump(8).Text = CStr(2)
-			optJump(9).Text = CStr(1)
+			optJump(0).Text = "10"
+			optJump(1).Text = "9"
+			optJump(2).Text = "8"
+			optJump(3).Text = "7"
+			optJump(4).Text = "6"
+			optJump(5).Text = "5"
+			optJump(6).Text = "4"
+			optJump(7).Text = "3"
+			optJump(8).Text = "2"
+			optJump(9).Text = "1"
 			
 			fraTime.Text = "Jump Adjustment"
 			fraTime.Visible = True
@@ -322,20 +322,20 @@ Partial Friend Class Form2
 				optJump(intCounter).Visible = True
 			Next 
 			
-			optJump(0).Text = CStr(12)
-			optJump(1).Text = CStr(11)
-			optJump(2).Text = CStr(10)
-			optJump(3).Text = CStr(9)
-			optJump(4).Text = CStr(8)
-			optJump(5).Text = CStr(7)
-			optJump(6).Text = CStr(6)
-			optJump(7).Text = CStr(5)
-			optJump(8).Text = CStr(4)
-			optJump(9).Text = CStr(3)
-			optJump(10).Text = CStr(2)
-			optJump(11).Text = CStr(1)
-			optJump(12).Text = CStr(0)
-			optJump(13).Text = CStr(-1)
+			optJump(0).Text = "12"
+			optJump(1).Text = "11"
+			optJump(2).Text = "10"
+			optJump(3).Text = "9"
+			optJump(4).Text = "8"
+			optJump(5).Text = "7"
+			optJump(6).Text = "6"
+			optJump(7).Text = "5"
+			optJump(8).Text = "4"
+			optJump(9).Text = "3"
+			optJump(10).Text = "2"
+			optJump(11).Text = "1"
+			optJump(12).Text = "0"
+			optJump(13).Text = "-1"
 			Label1.Text = "Enter Adjusted Speed Rating"
 			cmdRunners.Visible = True
 		End If
@@ -394,7 +394,7 @@ Partial Friend Class Form2
 			
 			' Yes leads to the foul ball inputs and No leads to the wild pitch and passed ball
 			' inputs.
-			intRolls = CShort(MsgBox("Possible Foul Ball?", MsgBoxStyle.YesNo, "WP/PB/Foul?"))
+			intRolls = MsgBox("Possible Foul Ball?", MsgBoxStyle.YesNo, "WP/PB/Foul?")
 			If intRolls = MsgBoxResult.Yes Then
 				Label1.Text = "Select Ballpark"
 				For intCounter = 0 To intTeams - 1
@@ -474,19 +474,19 @@ Partial Friend Class Form2
         SelectBallpark()
 
         If intBallpark = -1 Then
-            intRolls = CShort(MsgBox("You must select a ballpark"))
+            intRolls = MsgBox("You must select a ballpark")
         End If
 
         SelectMonth()
 
         If intStyle = -1 Then
-            intRolls = CShort(MsgBox("You must select a month"))
+            intRolls = MsgBox("You must select a month")
         End If
 
         SelectTime()
 
         If intWind = -1 Then
-            intRolls = CShort(MsgBox("You must select a time"))
+            intRolls = MsgBox("You must select a time")
         End If
 
         ' Each missing choice gets its own message, but the result is only shown when all three
@@ -507,7 +507,7 @@ Partial Friend Class Form2
         intStyle = -1
 
         If intCounter = -1 Then
-            intRolls = CShort(MsgBox("You must select a batting style"))
+            intRolls = MsgBox("You must select a batting style")
         End If
 
         intStyle = intCounter
@@ -515,19 +515,19 @@ Partial Friend Class Form2
         SelectBallpark()
 
         If intBallpark = -1 Then
-            intRolls = CShort(MsgBox("You must select a ballpark"))
+            intRolls = MsgBox("You must select a ballpark")
         End If
 
         SelectBuntRating()
 
         If intCounter = -1 Then
-            intRolls = CShort(MsgBox("You must select a bunting rating"))
+            intRolls = MsgBox("You must select a bunting rating")
         End If
 
         SelectWind()
 
         If intWind = -1 Then
-            intRolls = CShort(MsgBox("You must select a wind speed"))
+            intRolls = MsgBox("You must select a wind speed")
         End If
 
         ' The Deep result only runs when batting style, ballpark, power rating and wind are all
@@ -540,7 +540,7 @@ Partial Friend Class Form2
     End Sub
 	Private Sub cmdExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdExit.Click
 		
-		intRolls = CShort(MsgBox("Confirm Exit", MsgBoxStyle.YesNo, "Exit Assistant"))
+		intRolls = MsgBox("Confirm Exit", MsgBoxStyle.YesNo, "Exit Assistant")
 		
 		' End stops the program at once, and form closing events do not run.
 		If intRolls = MsgBoxResult.Yes Then
@@ -553,13 +553,13 @@ Partial Friend Class Form2
         SelectBattingStyle()
 
         If intCounter = -1 Then
-            intRolls = CShort(MsgBox("You must select a batting style"))
+            intRolls = MsgBox("You must select a batting style")
         End If
 
         SelectBallpark()
 
         If intBallpark = -1 Then
-            intRolls = CShort(MsgBox("You must select a ballpark"))
+            intRolls = MsgBox("You must select a ballpark")
         End If
 
         If intCounter <> -1 And intBallpark <> -1 Then
@@ -574,13 +574,13 @@ Partial Friend Class Form2
         SelectBuntRating()
 
         If intCounter = -1 Then
-            intRolls = CShort(MsgBox("You must select a bunting rating"))
+            intRolls = MsgBox("You must select a bunting rating")
         End If
 
         SelectSurface()
 
         If intBallpark = -1 Then
-            intRolls = CShort(MsgBox("You must select Grass or Turf"))
+            intRolls = MsgBox("You must select Grass or Turf")
         End If
 
         IFDefense()
@@ -588,7 +588,7 @@ Partial Friend Class Form2
         If intRolls = -1 Then
             ' The message result goes into intPos, not intRolls, so the -1 in intRolls is still
             ' there for the check below.
-            intPos = CShort(MsgBox("You must select an IF Defense"))
+            intPos = MsgBox("You must select an IF Defense")
         End If
 
         If intCounter <> -1 And intBallpark <> -1 And intRolls <> -1 Then

@@ -272,7 +272,7 @@ Call IncrementDiceRolls()
 
 Call Robbed()
 Else
-Text1.Text = CInt(arrDeep(intPos + 7)) & " ft"
+Text1.Text = arrDeep(intPos + 7) & " ft"
 
 Call IncrementDiceRolls()
 

@@ -38,7 +38,7 @@ Partial Friend Class Form2
 
 			optRange(intPos).Visible = True
 
-			intPos = CShort(intPos + 1)
+			intPos = intPos + 1
 
 		Loop 
 
@@ -50,7 +50,7 @@ Partial Friend Class Form2
 
 			OptBatting(intCounting).Enabled = False
 
-			intCounting = CShort(intCounting + 1)
+			intCounting = intCounting + 1
 
 		Loop
 
@@ -62,7 +62,7 @@ Partial Friend Class Form2
 
 			optBallpark(intCounting).Enabled = False
 
-			intCounting = CShort(intCounting + 1)
+			intCounting = intCounting + 1
 
 		Loop 
 
@@ -527,7 +527,7 @@ Partial Friend Class Form2
 
 		' -1 after SelectBuntRating means no rating was chosen. The MsgBox result is stored only
 		' to be discarded.
-		If intCounter = -1 Then intRolls = CShort(MsgBox("You must select a pickoff rating"))
+		If intCounter = -1 Then intRolls = MsgBox("You must select a pickoff rating")
 		If intCounter <> -1 Then Pickoff()
 
 	End Sub
@@ -558,13 +558,13 @@ Partial Friend Class Form2
 		If optError(18).Checked = True Then intStyle = 2
 		If optError(19).Checked = True Then intStyle = 1
 		If intStyle = -1 Then
-			intRolls = CShort(MsgBox("You must select an Error rating"))
+			intRolls = MsgBox("You must select an Error rating")
 		End If
 		' intRolls keeps the unadjusted rating, or -1, as a flag. The adjustments below still run
 		' on -1, but nothing is shown and ErrorResult is skipped.
 		intRolls = intStyle
 		If chkError(0).CheckState = System.Windows.Forms.CheckState.Checked Then
-			intStyle = CShort(intStyle - 6)
+			intStyle = intStyle - 6
 			strDirect = "Cold"
 			If intRolls <> -1 Then
 				Text1.Text = strDirect
@@ -574,7 +574,7 @@ Partial Friend Class Form2
 		' Playing in only applies when the last located fielder is an infielder (intPos 3 to 6).
 		' Before any location roll, intPos is 0, so this check is skipped.
 		If (intPos = 3 Or intPos = 4 Or intPos = 5 Or intPos = 6) AndAlso chkError(1).CheckState = System.Windows.Forms.CheckState.Checked Then
-			intStyle = CShort(intStyle - 6)
+			intStyle = intStyle - 6
 			strDirect = "In"
 			If intRolls <> -1 Then
 				Text1.Text = strDirect
@@ -584,7 +584,7 @@ Partial Friend Class Form2
 		' The floor keeps the rating at least 1. For example, 15 with Cold and In (intPos 4)
 		' becomes 3, while 4 with Cold becomes -2 and is raised to 1.
 		If intStyle < 1 Then intStyle = 1
-		strDirect = "Rating " & CStr(intStyle)
+		strDirect = "Rating " & intStyle
 		If intRolls <> -1 Then
 			Text1.Text = strDirect
 			IncrementDiceRolls()

@@ -274,20 +274,20 @@ Partial Friend Class Form2
         ' Captions are reset to the 10 to -3 scale that JumpRating reads from these buttons, so
         ' the Rundown prompt below shows the values RundownResult is given. cmdRunners reads the
         ' same buttons two points higher.
-        optJump(0).Text = CStr(10)
-        optJump(1).Text = CStr(9)
-        optJump(2).Text = CStr(8)
-        optJump(3).Text = CStr(7)
-        optJump(4).Text = CStr(6)
-        optJump(5).Text = CStr(5)
-        optJump(6).Text = CStr(4)
-        optJump(7).Text = CStr(3)
-        optJump(8).Text = CStr(2)
-        optJump(9).Text = CStr(1)
-        optJump(10).Text = CStr(0)
-        optJump(11).Text = CStr(-1)
-        optJump(12).Text = CStr(-2)
-        optJump(13).Text = CStr(-3)
+        optJump(0).Text = "10"
+        optJump(1).Text = "9"
+        optJump(2).Text = "8"
+        optJump(3).Text = "7"
+        optJump(4).Text = "6"
+        optJump(5).Text = "5"
+        optJump(6).Text = "4"
+        optJump(7).Text = "3"
+        optJump(8).Text = "2"
+        optJump(9).Text = "1"
+        optJump(10).Text = "0"
+        optJump(11).Text = "-1"
+        optJump(12).Text = "-2"
+        optJump(13).Text = "-3"
 
         lblCrazyPlay.Text = ""
         Text1.Text = CStr(RandomNumber(20, 1))
