@@ -4,42 +4,17 @@ Option Explicit On
 Partial Friend Class Form2
 	Inherits System.Windows.Forms.Form
 #Region "Vars"
-    ''' <summary>
-    ''' Visual Basic array bounds are upper indexes, not counts, so this holds 11 strings at 0 to
-    ''' 10. Each entry stays Nothing until something assigns it.
-    ''' </summary>
     Dim arrRolls(10) As String
-    ''' <summary>
-    ''' Nine entries, 0 to 8. Short values must stay within -32768 to 32767, or the assignment
-    ''' overflows.
-    ''' </summary>
     Dim arrBPE(8) As Short
-    ''' <summary>
-    ''' 141 entries, 0 to 140. An index of 141 throws IndexOutOfRangeException, as it does past the
-    ''' last index of any of these tables.
-    ''' </summary>
     Dim arrDeep(140) As Short
-    ''' <summary>
-    ''' 32 entries, 0 to 31. Unassigned entries read as 0, so a zero here cannot be told apart from
-    ''' a missing value.
-    ''' </summary>
     Dim arrDistance(31) As Short
 #End Region
 
-    ''' <summary>
-    ''' Every WithEvents control below stays Nothing until InitializeComponent runs, so no member
-    ''' may touch them before this call.
-    ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
         MyBase.New()
         InitializeComponent()
     End Sub
 
-    ''' <summary>
-    ''' Managed objects are released only when Disposing is True. On the finalizer path they may
-    ''' already be gone. MyBase.Dispose runs on both paths so the base form always frees its window
-    ''' handle.
-    ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> Protected Overrides Sub Dispose(ByVal Disposing As Boolean)
         If Disposing AndAlso components IsNot Nothing Then
             components.Dispose()
@@ -47,17 +22,9 @@ Partial Friend Class Form2
         MyBase.Dispose(Disposing)
     End Sub
 
-    ''' <summary>
-    ''' Assigning a new control to a WithEvents field moves its Handles-bound event handlers to that
-    ''' control. Assigning Nothing silently unhooks them.
-    ''' </summary>
     Public WithEvents cmdNormIFR As System.Windows.Forms.Button
     Public WithEvents chkDeep As System.Windows.Forms.CheckBox
     Public WithEvents _cmdChart_6 As System.Windows.Forms.Button
-    ''' <summary>
-    ''' The ballpark options run from 29 down to 0, thirty in all. Keep any lookup by suffix within
-    ''' that range.
-    ''' </summary>
     Public WithEvents _optBallpark_29 As System.Windows.Forms.RadioButton
     Public WithEvents _optBallpark_28 As System.Windows.Forms.RadioButton
     Public WithEvents _optBallpark_27 As System.Windows.Forms.RadioButton
@@ -92,9 +59,6 @@ Partial Friend Class Form2
     Public WithEvents lblAdjust As System.Windows.Forms.Label
     Public WithEvents fraAdjust As System.Windows.Forms.GroupBox
     Public WithEvents cmdYear As System.Windows.Forms.Button
-    ''' <summary>
-    ''' The season options declared here run from 53 down to 4.
-    ''' </summary>
     Public WithEvents _optYear_53 As System.Windows.Forms.RadioButton
     Public WithEvents _optYear_52 As System.Windows.Forms.RadioButton
     Public WithEvents _optYear_51 As System.Windows.Forms.RadioButton
