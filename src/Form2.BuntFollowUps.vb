@@ -123,7 +123,7 @@ Partial Friend Class Form2
         JumpRating()
         ' This handler treats -99, not -1, as a missing Speed rating.
         If intStyle = -99 Then
-            intRolls = MsgBox("Enter a Speed rating", 0, "Speed")
+            intRolls = MsgBox("Enter a Speed rating", MsgBoxStyle.OkOnly, "Speed")
         End If
         ' strAddText acts as a mode here. Any text other than these two exact strings runs neither
         ' roll.
@@ -190,7 +190,7 @@ Partial Friend Class Form2
     Private Sub cmdBuntStrikeout_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBuntStrikeout.Click
         BuntStrikeout()
         If intStyle = -1 Then
-            intRolls = MsgBox("Enter Pitcher's K/9 Rating", 0, "Strikeout?")
+            intRolls = MsgBox("Enter Pitcher's K/9 Rating", MsgBoxStyle.OkOnly, "Strikeout?")
         End If
         If intStyle <> -1 Then
             BuntK()
